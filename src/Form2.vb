@@ -93,6 +93,8 @@ err_validate:
 	
 	Private Sub cmd_submit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_submit.Click
 		
+		On Error GoTo err_submit
+		
 		Dim arrWords(11) As String
 		
 		arrWords(0) = "Blue"
@@ -109,6 +111,12 @@ err_validate:
 		arrWords(11) = "Half"
 		
 		MsgBox(Validate_Renamed(arrWords))
+		
+		Exit Sub
+		
+err_submit: 
+		' A missing or short file is reported here rather than ending the program.
+		MsgBox(Err.Description)
 		
 	End Sub
 	

@@ -129,22 +129,20 @@ Public Class Form2Tests
 	End Sub
 
 	<Fact>
-	Public Sub SubmitRaisesError53ForAMissingFileOrOneOutsideTheWorkingFolder()
+	Public Sub SubmitReportsError53ForAMissingFileOrOneOutsideTheWorkingFolder()
 		System.IO.File.WriteAllLines(System.IO.Path.Combine(Folder, "..", "outside.txt"), PromptWords)
 		Using form As Form2 = Shown("nobody")
-			Assert.Throws(Of System.IO.FileNotFoundException)(Sub() SubmitAndReadMessage(form))
+			Assert.Equal("Could not find file """ & System.IO.Path.Combine(Folder, "nobody.txt") & """", SubmitAndReadMessage(form))
 			form.username.Text = "../outside"
-			Assert.Throws(Of System.IO.FileNotFoundException)(Sub() SubmitAndReadMessage(form))
+			Assert.Equal("File not found.", SubmitAndReadMessage(form))
 		End Using
 	End Sub
 
 	<Fact>
-	Public Sub SubmitPassesOnTheReadErrorOfAShortFileWithTheFileClosed()
+	Public Sub SubmitReportsTheReadErrorOfAShortFileWithTheFileClosed()
 		System.IO.File.WriteAllLines("amy.txt", PromptWords.Take(11))
 		Using form As Form2 = Shown("amy")
-			' Mono's Visual Basic run-time raises its read error as an ArgumentException.
-			Dim readError As System.ArgumentException = Assert.Throws(Of System.ArgumentException)(Sub() SubmitAndReadMessage(form))
-			Assert.Equal("Input past end of file.", readError.Message)
+			Assert.Equal("Input past end of file.", SubmitAndReadMessage(form))
 		End Using
 		' Form1 writes through file number 1, which a file left open by the check would still hold.
 		Using form As New Form1()
