@@ -55,7 +55,7 @@ Partial Friend Class Form2
 		strBaseDir = System.IO.Path.GetFullPath(System.IO.Directory.GetCurrentDirectory())
 		' The trailing separator stops the prefix check below from accepting a sibling folder,
 		' such as "C:\app2" against base "C:\app".
-		If Not strBaseDir.EndsWith(CStr(System.IO.Path.DirectorySeparatorChar)) Then
+		If Not strBaseDir.EndsWith(System.IO.Path.DirectorySeparatorChar) Then
 			strBaseDir = strBaseDir & System.IO.Path.DirectorySeparatorChar
 		End If
 		strFilePath = System.IO.Path.GetFullPath(System.IO.Path.Combine(strBaseDir, username.Text & ".txt"))
